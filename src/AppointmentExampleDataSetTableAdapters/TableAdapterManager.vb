@@ -33,8 +33,8 @@ Namespace AppointmentExampleDataSetTableAdapters
             If Not dataSet.HasChanges Then
                 Return 0
             End If
-            Dim adapters As New Global.System.Collections.Generic.List(Of Global.System.Data.SqlClient.SqlDataAdapter)
-            Dim tables As New Global.System.Collections.Generic.List(Of Global.System.Data.DataTable)
+            Dim adapters As New List(Of SqlClient.SqlDataAdapter)
+            Dim tables As New List(Of DataTable)
             If Me.employeeTableAdapter IsNot Nothing Then
                 adapters.Add(Me.employeeTableAdapter.Adapter)
                 tables.Add(dataSet.employee)
@@ -47,36 +47,41 @@ Namespace AppointmentExampleDataSetTableAdapters
                 adapters.Add(Me.apptTableAdapter.Adapter)
                 tables.Add(dataSet.appt)
             End If
-            Dim ownConnections = adapters.ConvertAll(Function(a) a.InsertCommand.Connection)
-            Dim connection As Global.System.Data.SqlClient.SqlConnection = ownConnections(0)
-            Dim backup As Global.System.Data.DataSet = Nothing
+            ' The rows of each step are taken before anything is sent: an inserted row that the
+            ' database's answer refreshes must not come again among the updated ones.
+            Dim steps As New List(Of KeyValuePair(Of SqlClient.SqlDataAdapter, DataRow()))
+            For Each state In {DataViewRowState.Added, DataViewRowState.ModifiedCurrent, DataViewRowState.Deleted}
+                For n As Integer = 0 To adapters.Count - 1
+                    Dim i As Integer = If(state = DataViewRowState.Deleted, adapters.Count - 1 - n, n)
+                    Dim rows As DataRow() = tables(i).Select(Nothing, Nothing, state)
+                    If rows.Length > 0 Then
+                        steps.Add(New KeyValuePair(Of SqlClient.SqlDataAdapter, DataRow())(adapters(i), rows))
+                    End If
+                Next
+            Next
+            Dim addedRows As DataRow() = steps.Where(Function(s) s.Value(0).RowState = DataRowState.Added).SelectMany(Function(s) s.Value).ToArray()
+            Dim backup As DataSet = Nothing
             If Me.BackupDataSetBeforeUpdate Then
                 backup = dataSet.Copy
             End If
-            Dim wasClosed As Boolean = (connection.State = Global.System.Data.ConnectionState.Closed)
+            Dim ownConnections As List(Of SqlClient.SqlConnection) = adapters.ConvertAll(Function(a) a.InsertCommand.Connection)
+            Dim connection As SqlClient.SqlConnection = ownConnections(0)
+            Dim wasClosed As Boolean = (connection.State = ConnectionState.Closed)
             If wasClosed Then
                 connection.Open()
             End If
-            Dim transaction As Global.System.Data.SqlClient.SqlTransaction = connection.BeginTransaction
-            Dim savedRows As New Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)
+            Dim transaction As SqlClient.SqlTransaction = connection.BeginTransaction
             Dim count As Integer = 0
             Try
                 For i As Integer = 0 To adapters.Count - 1
                     Enlist(adapters(i), connection, transaction)
                     adapters(i).AcceptChangesDuringUpdate = False
                 Next
-                For Each state As Global.System.Data.DataViewRowState In New Global.System.Data.DataViewRowState() {Global.System.Data.DataViewRowState.Added, Global.System.Data.DataViewRowState.ModifiedCurrent, Global.System.Data.DataViewRowState.Deleted}
-                    For n As Integer = 0 To adapters.Count - 1
-                        Dim i As Integer = If(state = Global.System.Data.DataViewRowState.Deleted, adapters.Count - 1 - n, n)
-                        Dim rows As Global.System.Data.DataRow() = tables(i).Select(Nothing, Nothing, state)
-                        If rows.Length > 0 Then
-                            count += adapters(i).Update(rows)
-                            savedRows.AddRange(rows)
-                        End If
-                    Next
+                For Each [step] In steps
+                    count += [step].Key.Update([step].Value)
                 Next
                 transaction.Commit()
-                For Each row As Global.System.Data.DataRow In savedRows
+                For Each row As DataRow In steps.SelectMany(Function(s) s.Value)
                     row.AcceptChanges()
                 Next
             Catch
@@ -84,6 +89,14 @@ Namespace AppointmentExampleDataSetTableAdapters
                 If backup IsNot Nothing Then
                     dataSet.Clear()
                     dataSet.Merge(backup)
+                Else
+                    ' Inserted rows that the database's answer refreshed are new again.
+                    For Each row As DataRow In addedRows
+                        If row.RowState <> DataRowState.Added Then
+                            row.AcceptChanges()
+                            row.SetAdded()
+                        End If
+                    Next
                 End If
                 Throw
             Finally
@@ -98,8 +111,8 @@ Namespace AppointmentExampleDataSetTableAdapters
             Return count
         End Function
 
-        Private Shared Sub Enlist(ByVal adapter As Global.System.Data.SqlClient.SqlDataAdapter, ByVal connection As Global.System.Data.SqlClient.SqlConnection, ByVal transaction As Global.System.Data.SqlClient.SqlTransaction)
-            For Each command As Global.System.Data.SqlClient.SqlCommand In New Global.System.Data.SqlClient.SqlCommand() {adapter.InsertCommand, adapter.UpdateCommand, adapter.DeleteCommand}
+        Private Shared Sub Enlist(ByVal adapter As SqlClient.SqlDataAdapter, ByVal connection As SqlClient.SqlConnection, ByVal transaction As SqlClient.SqlTransaction)
+            For Each command As SqlClient.SqlCommand In {adapter.InsertCommand, adapter.UpdateCommand, adapter.DeleteCommand}
                 command.Connection = connection
                 command.Transaction = transaction
             Next
