@@ -15,6 +15,7 @@ Public Class TdsSession
 
     Private ReadOnly _client As TcpClient
     Private ReadOnly _stream As NetworkStream
+    Private ReadOnly _db As Database
     Private ReadOnly _connection As SqliteConnection
     Private _transaction As SqliteTransaction
     Private _transactionCount As Long
@@ -32,8 +33,6 @@ Public Class TdsSession
         _db = db
     End Sub
 
-    Private ReadOnly _db As Database
-
     Public Sub Run()
         Try
             Dim type As Byte
@@ -50,7 +49,7 @@ Public Class TdsSession
                 End Select
                 Send()
             End While
-        Catch ex As Exception When TypeOf ex Is IOException OrElse TypeOf ex Is SocketException OrElse TypeOf ex Is InvalidDataException
+        Catch ex As Exception
             Console.Error.WriteLine("SqlServer stand-in: " & ex.Message)
         Finally
             _transaction?.Dispose()
@@ -252,22 +251,26 @@ Public Class TdsSession
 
     Private Sub TransactionRequest(ByVal message As Byte())
         Dim request = BitConverter.ToUInt16(message, SkipAllHeaders(message))
-        Dim descriptor = New Byte() {8}.Concat(BitConverter.GetBytes(_transactionCount)).ToArray()
         Select Case request
             Case 5
                 _transaction = _connection.BeginTransaction(deferred:=False)
                 _transactionCount += 1
-                EnvChange(8, New Byte() {8}.Concat(BitConverter.GetBytes(_transactionCount)).ToArray(), New Byte() {0})
+                EnvChange(8, TransactionDescriptor(), New Byte() {0})
             Case 7, 8
                 If request = 7 Then _transaction?.Commit() Else _transaction?.Rollback()
                 _transaction?.Dispose()
                 _transaction = Nothing
-                EnvChange(CByte(request + 2), New Byte() {0}, descriptor)
+                EnvChange(CByte(request + 2), New Byte() {0}, TransactionDescriptor())
             Case Else
                 Throw New InvalidDataException("transaction request " & request & " is not served")
         End Select
         Done(&HFD, 0, 0, 0)
     End Sub
+
+    ''' <summary>The 8-byte descriptor of the connection's current transaction, with its length.</summary>
+    Private Function TransactionDescriptor() As Byte()
+        Return New Byte() {8}.Concat(BitConverter.GetBytes(_transactionCount)).ToArray()
+    End Function
 
     ' ---- statements and results ----
 
@@ -293,7 +296,7 @@ Public Class TdsSession
                     End Using
                 End Using
             Next
-        Catch ex As Exception When TypeOf ex Is SqliteException OrElse TypeOf ex Is NotSupportedException
+        Catch ex As Exception
             ErrorToken(ex.Message)
             Done(doneToken, &H3, 0, 0)
         End Try
