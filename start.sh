@@ -1,6 +1,6 @@
 #!/usr/bin/env bash
 # Starts the program together with the SQL Server stand-in (building first if needed).
-# Without a desktop, run it as: xvfb-run -a ./start.sh
+# Without a desktop, run it as: xvfb-run -a -s "-screen 0 1280x1024x24 -noreset" ./start.sh
 set -u
 cd "$(dirname "$0")"
 [ -f src/bin/Debug/net48/CustomAppointment.exe ] && [ -f stubs/SqlServer/bin/Debug/net10.0/SqlServer.dll ] ||
