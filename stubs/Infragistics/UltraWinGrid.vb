@@ -21,8 +21,19 @@ Namespace Infragistics.Win.UltraWinGrid
         OutlookGroupBy
     End Enum
 
+    ''' <summary>
+    ''' A combo whose drop-down shows each row's cells in the columns of the first band, in
+    ''' VisiblePosition order; the closed box shows the DisplayMember.
+    ''' </summary>
     Public Class UltraCombo
         Inherits Infragistics.Win.ListComboBase
+
+        Private _columns As UltraGridColumn()
+        Private _columnWidths As Integer()
+
+        Public Sub New()
+            Me.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawFixed
+        End Sub
 
         Public ReadOnly Property CheckedListSettings As New CheckedListSettings
         Public ReadOnly Property DisplayLayout As New UltraGridLayout
@@ -49,6 +60,51 @@ Namespace Infragistics.Win.UltraWinGrid
         Friend Function CellValue(ByVal item As Object, ByVal key As String) As Object
             Return Me.FilterItemOnProperty(item, key)
         End Function
+
+        ''' <summary>Sizes the band's columns to the rows just bound, and the drop-down to the columns.</summary>
+        Protected Overrides Sub SetItemsCore(ByVal value As System.Collections.IList)
+            MyBase.SetItemsCore(value)
+            If Me.DisplayLayout.BandsSerializer.Count = 0 Then
+                Return
+            End If
+            Dim columns As New System.Collections.Generic.List(Of UltraGridColumn)
+            For Each column As UltraGridColumn In Me.DisplayLayout.BandsSerializer(0).Columns
+                columns.Add(column)
+            Next
+            columns.Sort(Function(a, b) a.Header.VisiblePosition.CompareTo(b.Header.VisiblePosition))
+            _columns = columns.ToArray()
+            _columnWidths = New Integer(_columns.Length - 1) {}
+            Dim total As Integer = System.Windows.Forms.SystemInformation.VerticalScrollBarWidth
+            For i As Integer = 0 To _columns.Length - 1
+                For Each item As Object In Me.Items
+                    Dim text As String = System.Convert.ToString(Me.CellValue(item, _columns(i).Key))
+                    _columnWidths(i) = System.Math.Max(_columnWidths(i), System.Windows.Forms.TextRenderer.MeasureText(text, Me.Font).Width + 6)
+                Next
+                total += _columnWidths(i)
+            Next
+            Me.DropDownWidth = System.Math.Max(Me.Width, total)
+        End Sub
+
+        ''' <summary>Draws a row's cells in the band's columns in the drop-down, its DisplayMember in the closed box.</summary>
+        Protected Overrides Sub OnDrawItem(ByVal e As System.Windows.Forms.DrawItemEventArgs)
+            e.DrawBackground()
+            If e.Index >= 0 Then
+                Dim item As Object = Me.Items(e.Index)
+                Dim flags As System.Windows.Forms.TextFormatFlags = System.Windows.Forms.TextFormatFlags.VerticalCenter Or System.Windows.Forms.TextFormatFlags.NoPrefix
+                If _columns Is Nothing OrElse (e.State And System.Windows.Forms.DrawItemState.ComboBoxEdit) <> 0 Then
+                    System.Windows.Forms.TextRenderer.DrawText(e.Graphics, Me.GetItemText(item), e.Font, e.Bounds, e.ForeColor, flags)
+                Else
+                    Dim x As Integer = e.Bounds.X
+                    For i As Integer = 0 To _columns.Length - 1
+                        Dim cell As New System.Drawing.Rectangle(x, e.Bounds.Y, _columnWidths(i), e.Bounds.Height)
+                        System.Windows.Forms.TextRenderer.DrawText(e.Graphics, System.Convert.ToString(Me.CellValue(item, _columns(i).Key)), e.Font, cell, e.ForeColor, flags)
+                        x += _columnWidths(i)
+                    Next
+                End If
+            End If
+            e.DrawFocusRectangle()
+            MyBase.OnDrawItem(e)
+        End Sub
     End Class
 
     Public Class UltraGridRow

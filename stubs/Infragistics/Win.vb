@@ -1,6 +1,7 @@
 ' Stand-in for the third-party Infragistics.Win library: a small working replacement with only the
 ' members that AppointmentEditForm uses. The combos are Windows Forms combo boxes bound to a data
-' source; appearance and layout members are plain properties that change nothing on screen.
+' source; appearance and layout members are plain properties that change nothing on screen, but for
+' the band's columns, which the UltraCombo's drop-down shows.
 Namespace Infragistics.Win
 
     Public Enum UIElementBorderStyle
