@@ -34,6 +34,23 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub SaveOfAnAppointmentChangedMeanwhileIsReportedAndTheListShowsTheStoredRow()
+        Dim id = OwnAppointment("changed meanwhile").apptID
+        Dim caption = AnswerMessageBox(
+            Sub() OpenFromTheList(id,
+                Sub(dialog)
+                    Dim adapter As New apptTableAdapter
+                    Dim theirs = adapter.GetData()
+                    theirs.FindByapptID(id).description = "their edit"
+                    adapter.Update(theirs)
+                    Find(Of TextBox)(dialog, "DescriptionTextBox").Text = "my edit"
+                    Find(Of Button)(dialog, "btnSave").PerformClick()
+                End Sub))
+        Assert.Equal("Appointments", caption)
+        Assert.Equal("their edit", New apptTableAdapter().GetData().FindByapptID(id).description)
+    End Sub
+
+    <Fact>
     Public Sub CancelInTheDialogSavesNothing()
         Dim before = OwnAppointment("left alone in the list")
         OpenFromTheList(before.apptID,

@@ -37,6 +37,26 @@ Friend Module UserActions
         End If
     End Sub
 
+    ''' <summary>Runs open and answers OK to the message box that it shows; returns the box's caption.</summary>
+    Public Function AnswerMessageBox(ByVal open As Action) As String
+        Dim caption As String = Nothing
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.GetType().DeclaringType Is GetType(MessageBox))
+                If box Is Nothing Then Return
+                caption = box.Text
+                box.DialogResult = DialogResult.OK
+            End Sub
+        timer.Start()
+        Try
+            open()
+        Finally
+            timer.Dispose()
+        End Try
+        Return caption
+    End Function
+
     Public Function Find(Of T As Control)(ByVal form As Form, ByVal name As String) As T
         Return CType(form.Controls.Find(name, True).Single(), T)
     End Function
