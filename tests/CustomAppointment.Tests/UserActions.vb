@@ -2,10 +2,11 @@
 Friend Module UserActions
 
     ''' <summary>
-    ''' Runs open, which shows a modal dialog of type T, and acts on the dialog once it is on screen;
-    ''' the dialog is closed with Abort if the acts leave it open for ten seconds.
+    ''' Runs open, which shows a modal dialog of type T (that isDialog, when given, accepts), and acts
+    ''' on the dialog once it is on screen; the dialog is closed with Abort if the acts leave it open
+    ''' for ten seconds.
     ''' </summary>
-    Public Sub ActOnDialog(Of T As Form)(ByVal open As Action, ByVal act As Action(Of T))
+    Public Sub ActOnDialog(Of T As Form)(ByVal open As Action, ByVal act As Action(Of T), Optional ByVal isDialog As Func(Of T, Boolean) = Nothing)
         Dim failure As Exception = Nothing
         Dim dialog As T = Nothing
         Dim waited = 0
@@ -17,7 +18,7 @@ Friend Module UserActions
                     If waited > 10000 Then dialog.DialogResult = DialogResult.Abort
                     Return
                 End If
-                dialog = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                dialog = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible AndAlso (isDialog Is Nothing OrElse isDialog(f)))
                 If dialog Is Nothing Then Return
                 Try
                     act(dialog)
@@ -40,20 +41,12 @@ Friend Module UserActions
     ''' <summary>Runs open and answers OK to the message box that it shows; returns the box's caption.</summary>
     Public Function AnswerMessageBox(ByVal open As Action) As String
         Dim caption As String = Nothing
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick,
-            Sub()
-                Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.GetType().DeclaringType Is GetType(MessageBox))
-                If box Is Nothing Then Return
+        ActOnDialog(Of Form)(open,
+            Sub(box)
                 caption = box.Text
                 box.DialogResult = DialogResult.OK
-            End Sub
-        timer.Start()
-        Try
-            open()
-        Finally
-            timer.Dispose()
-        End Try
+            End Sub,
+            Function(f) f.GetType().DeclaringType Is GetType(MessageBox))
         Return caption
     End Function
 
