@@ -33,7 +33,7 @@ Public Class AppointmentEditForm
     ''' Writes the edits into the caller's row only; nothing is sent to the database here. Save
     ''' closes the dialog with OK.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         _appt.startTime = Me.StartTimeDateTimePicker.Value
         _appt.endTime = Me.EndTimeDateTimePicker.Value
         ' Needs a selected employee row, since the subject reads its FullName cell.
